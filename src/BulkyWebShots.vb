@@ -12,8 +12,8 @@ Public Class BulkyWebShots
 
         Try
             Dim url As String
-            ' Lines end in CR LF, so every piece after the first starts with LF; Trim removes it.
-            For Each url In websites.Text.Split(Chr(13))
+            ' Lines end in CR LF or in LF alone; the empty pieces between CR and LF are skipped below.
+            For Each url In websites.Text.Split(Chr(13), Chr(10))
                 ' Quotes are stripped so the address stays one quoted argument.
                 Dim target As String = url.Trim().Replace("""", "")
                 If target.Length > 0 Then
