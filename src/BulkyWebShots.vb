@@ -17,7 +17,8 @@ Public Class BulkyWebShots
                 ' Quotes are stripped so the address stays one quoted argument.
                 Dim target As String = url.Trim().Replace("""", "")
                 If target.Length > 0 Then
-                    Process.Start("capture.exe", """" & target & """" & " image" & img.ToString & ".jpg")
+                    Using Process.Start("capture.exe", """" & target & """" & " image" & img.ToString & ".jpg")
+                    End Using
 
                     img = img + 1
                 End If
